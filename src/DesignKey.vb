@@ -1,6 +1,6 @@
 Public Class DesignKey
-    Friend Shared Function fvu(ByVal b As Integer) As String
-        Select Case b
+    Friend Shared Function ForType(ByVal ruleType As Integer) As String
+        Select Case ruleType
             Case ESRule.eTYPE.eTmp : Return "tmp"
             Case ESRule.eTYPE.eDbDef : Return "db"
             ' Union, join and chart types share the "table" key.

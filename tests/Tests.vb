@@ -6,8 +6,8 @@ Imports Xunit
 Public Class Tests
     <Fact>
     Sub DesignKeyOfRuleType()
-        Assert.Equal("table", DesignKey.fvu(ESRule.eTYPE.eTableJoin))
-        Assert.Equal("folder", DesignKey.fvu(99))
+        Assert.Equal("table", DesignKey.ForType(ESRule.eTYPE.eTableJoin))
+        Assert.Equal("folder", DesignKey.ForType(99))
     End Sub
 
     <Fact>
