@@ -12,13 +12,10 @@ Public Class ShowData
     ''' </summary>
     Friend Shared Sub SetRsData(grid As MyGrid, ByVal rs As CLDBCommon.IESRecordset, Optional ByVal keyid As String = "", Optional Orderby As String = "", Optional sort As SortOrder = SortOrder.None)
         Dim dta As DataTable
-        Dim msg As String = String.Empty
         '-->
         dta = TransData.TransRs(rs, "", Nothing, 0, 0)
         '<--
-        msg = msg & vbNewLine & Now
         grid.SetDataSource(dta, keyid, Orderby, sort, Nothing, True, Nothing)
-        msg = msg & vbNewLine & Now
         dta = Nothing
         Return
     End Sub
